@@ -58,5 +58,15 @@ Partial Public Class Form1
     Friend WithEvents RadioPingvinToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RadioMoravaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RadioB92ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    ''' <summary>
+    ''' The volume buttons send WM_APPCOMMAND through user32; the app command sits in lParam's high
+    ''' word. The unwired recording handlers drive winmm's MCI.
+    ''' </summary>
+    Private Declare Function SendMessageW Lib "user32" (ByVal hWnd As IntPtr, ByVal Msg As Integer, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As IntPtr
+    Private Const WM_APPCOMMAND As Integer = &H319
+    Private Const APPCOMMAND_VOLUME_MUTE As Integer = &H80000
+    Private Const APPCOMMAND_VOLUME_DOWN As Integer = &H90000
+    Private Const APPCOMMAND_VOLUME_UP As Integer = &HA0000
+    Private Declare Function mciSendString Lib "winmm" Alias "mciSendStringA" (ByVal lpstrCommand As String, ByVal lpstrReturnString As String, ByVal uReturnLength As Integer, ByVal hwndCallback As Integer) As Integer
 End Class
 End Namespace

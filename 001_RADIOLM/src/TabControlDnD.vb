@@ -7,7 +7,7 @@ Imports System.Drawing
 Namespace RADIO_LM
 
 Public Class TabControlDnD
-    Inherits TabControl
+    Inherits System.Windows.Forms.TabControl
     '------------------------------------------------------------------------------------------------------------------
     ' used for storing draging source TabPage
     '------------------------------------------------------------------------------------------------------------------

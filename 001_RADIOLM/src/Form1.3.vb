@@ -10,7 +10,26 @@ Partial Public Class Form1
         Button14.PerformClick()
 
     End Sub
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    ''' <summary>
+    ''' Tunes the station saved in Core32.txt, which the still open InitialForm has read.
+    ''' </summary>
+    Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
+        InitialForm.Button1.PerformClick()
+    End Sub
+
+    Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click, PodešavanjaToolStripMenuItem1.Click
+        AutoStart.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Keeps MiniWidget in step with tuning that did not come from the slider (menus, autostart).
+    ''' </summary>
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        MiniWidget.Label1.Text = Label1.Text
+        MiniWidget.Label2.Text = Label2.Text
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click, PrikažiRadioStaniceToolStripMenuItem.Click
         ViewStations.Show()
 
     End Sub
@@ -91,7 +110,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click, ToolStripMenuItem30.Click
         ' The browser in decoder is pointed away from the station page, which replaces the current
         ' stream.
         decoder.WebBrowser1.Navigate("www.stopasasa.ru")
@@ -496,7 +515,7 @@ Partial Public Class Form1
         Me.Visible = False
     End Sub
 
-    Private Sub VratiSeUProgramToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub VratiSeUProgramToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem29.Click
         Me.ShowInTaskbar = True
         Me.Visible = True
         ' The restore step puts back the menu meant for the visible window, reversing the swap
@@ -566,7 +585,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub IzadjiIzProgramaToolStripMenuItem2_Click(sender As Object, e As EventArgs)
+    Private Sub IzadjiIzProgramaToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles IzadjiIzProgramaToolStripMenuItem3.Click
         Me.Close()
     End Sub
 End Class

@@ -1,49 +1,13 @@
 ''' <summary>
-''' The player's jobs, run through its default form instances as the program joins them. Each test
-''' works in a temporary current folder of its own, where the program looks for Core32.txt, and
-''' closes every form it leaves open.
+''' The main window's jobs, through Form1 as the program opens it.
 ''' </summary>
 Public Class PlayerTests
-    Implements IDisposable
+    Inherits FormTest
 
-    Private ReadOnly home As String = Directory.GetCurrentDirectory()
-    Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-
-    Public Sub New()
-        Directory.CreateDirectory(folder)
-        Directory.SetCurrentDirectory(folder)
+    Private Shared Sub AssertTuned(main As Form1, position As Integer, labels As String())
+        Assert.Equal(position, main.TrackBar1.Value)
+        Assert.Equal(labels, {main.Label1.Text, main.Label2.Text, main.Label12.Text, main.Label7.Text, main.Label17.Text, main.Label19.Text, main.Label21.Text})
     End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            open.Close()
-        Next
-        Application.DoEvents()
-        Directory.SetCurrentDirectory(home)
-        Directory.Delete(folder, True)
-    End Sub
-
-    Private Shared Sub PumpUntil(done As Func(Of Boolean))
-        Dim limit As Date = Date.Now.AddSeconds(30)
-        Do Until done() OrElse Date.Now > limit
-            Application.DoEvents()
-            Threading.Thread.Sleep(1)
-        Loop
-        Assert.True(done(), "timed out")
-    End Sub
-
-    ''' <summary>
-    ''' Starts the program as its MyApplication does, with Core32.txt holding the given text, and
-    ''' waits until the splash has handed over to the main window.
-    ''' </summary>
-    Private Shared Function Start(core32 As String) As Form1
-        If core32 IsNot Nothing Then File.WriteAllText("Core32.txt", core32)
-        Dim splash As InitialForm = InitialForm
-        splash.Timer2.Interval = 1
-        splash.Show()
-        PumpUntil(Function() splash.IsDisposed)
-        Return Form1
-    End Function
 
     <Fact>
     Public Sub StartShowsTheSplashThenTheMainWindowWithItsMenus()
@@ -53,5 +17,104 @@ Public Class PlayerTests
         Assert.Equal(16, main.PrikažiRadioStaniceToolStripMenuItem.DropDownItems.Count)
         Assert.Equal(16, main.ToolStripMenuItem2.DropDownItems.Count)
         Assert.Same(main.ContextMenuStrip2, main.NotifyIcon1.ContextMenuStrip)
+    End Sub
+
+    <Fact>
+    Public Sub SliderTunesAStationOrShowsNoSignal()
+        Dim main As Form1 = Start("AutoStartStation == 0")
+        main.TrackBar1.Value = 109
+        Raise(main.TrackBar1, "OnScroll", EventArgs.Empty)
+        AssertTuned(main, 109, {"98.40 MHz", "Radio BN", "98.40 MHz", "Republika Srpska(Biljeljina)", "Narodna", "Vrlo Dobar - 4.1", "Odličan - 4.5"})
+        Assert.Equal({"98.40 MHz", "Radio BN"}, {MiniWidget.Label1.Text, MiniWidget.Label2.Text})
+        ' Position 21 has a no-signal block and, after it, the station's block.
+        main.TrackBar1.Value = 21
+        Raise(main.TrackBar1, "OnScroll", EventArgs.Empty)
+        Assert.Equal("Radio Vladimirci", main.Label2.Text)
+        Assert.Equal("Radio Vladimirci", MiniWidget.Label2.Text)
+        main.TrackBar1.Value = 110
+        Raise(main.TrackBar1, "OnScroll", EventArgs.Empty)
+        Dim none As String = "Infromacija nije dostupna"
+        AssertTuned(main, 110, {"98.50 MHz", "Nema signala", none, none, none, none, none})
+        Assert.Equal({"98.50 MHz", "Nema signala"}, {MiniWidget.Label1.Text, MiniWidget.Label2.Text})
+    End Sub
+
+    <Fact>
+    Public Sub PustiTunesTheSlidersStationAndLeavesOtherPositionsAlone()
+        Dim main As Form1 = Start("AutoStartStation == 0")
+        main.TrackBar1.Value = 118
+        main.Button3.PerformClick()
+        Assert.Equal({"99.30 MHz", "Radio AS"}, {main.Label1.Text, main.Label2.Text})
+        main.TrackBar1.Value = 119
+        main.Button3.PerformClick()
+        Assert.Equal({"99.30 MHz", "Radio AS"}, {main.Label1.Text, main.Label2.Text})
+    End Sub
+
+    <Fact>
+    Public Sub MenuItemsTuneTheirStations()
+        Dim main As Form1 = Start("AutoStartStation == 0")
+        main.ToolStripMenuItem12.PerformClick()
+        AssertTuned(main, 8, {"88.30 MHz", "RadioTunes 80s", "88.30 MHz", "SAD(NewYork)", "Klasični Rok", "Odličan - 4.6", "Vrlo Dobar - 3.8"})
+        Assert.Equal("RadioTunes 80s", MiniWidget.Label2.Text)
+        main.ToolStripMenuItem11.PerformClick()
+        AssertTuned(main, 193, {"106.80 MHz", "Radio TopFM", "106.80 MHz", "Srbija(Beograd)", "Pop", "Vrlo Dobar - 4", "Vrlo Dobar - 3.7"})
+    End Sub
+
+    <Fact>
+    Public Sub ThemeRecoloursTheWindowItsMenuAndTheListedForms()
+        Dim main As Form1 = Start("AutoStartStation == 0")
+        main.ZelenaToolStripMenuItem.PerformClick()
+        Assert.Equal(Color.Green, main.BackColor)
+        Assert.Equal(Color.Green, main.MenuStrip1.BackColor)
+        Assert.Equal(Color.Green, My.Forms.TabControl.BackColor)
+        Assert.Equal(Color.Green, BrowseStations.BackColor)
+        Assert.Equal(Color.Green, Topic1.BackColor)
+    End Sub
+
+    <Fact>
+    Public Sub BackgroundListeningHidesTheWindowUntilTheTrayBringsItBack()
+        Dim main As Form1 = Start("AutoStartStation == 0")
+        main.Button7.PerformClick()
+        Assert.False(main.Visible)
+        Assert.Same(main.ContextMenuStrip1, main.NotifyIcon1.ContextMenuStrip)
+        main.ToolStripMenuItem29.PerformClick()
+        Assert.True(main.Visible)
+        Assert.Same(main.ContextMenuStrip2, main.NotifyIcon1.ContextMenuStrip)
+    End Sub
+
+    <Fact>
+    Public Sub MiniModeShowsTheWidgetWhichFollowsTrayTuning()
+        Dim main As Form1 = Start("AutoStartStation == 0")
+        main.MiniModToolStripMenuItem1.PerformClick()
+        Assert.False(main.Visible)
+        Assert.True(MiniWidget.Visible)
+        main.ToolStripMenuItem21.PerformClick()
+        Assert.Equal("Radio BN", main.Label2.Text)
+        PumpUntil(Function() MiniWidget.Label2.Text = "Radio BN")
+        Assert.Equal("98.40 MHz", MiniWidget.Label1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ButtonsAndItemsOpenTheirWindowsAndIzađiCloses()
+        Dim main As Form1 = Start("AutoStartStation == 0")
+        main.PrikažiRadioStaniceToolStripMenuItem.PerformClick()
+        Assert.True(ViewStations.Visible)
+        main.Button13.PerformClick()
+        Assert.True(AutoStart.Visible)
+        AutoStart.Close()
+        main.PodešavanjaToolStripMenuItem1.PerformClick()
+        Assert.True(AutoStart.Visible)
+        main.PretragaStanicaToolStripMenuItem.PerformClick()
+        Assert.True(BrowseStations.Visible)
+        main.IzadjiToolStripMenuItem.PerformClick()
+        PumpUntil(Function() main.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub VolumeButtonsRunThroughTheStandIn()
+        Dim main As Form1 = Start("AutoStartStation == 0")
+        main.Button9.PerformClick()
+        main.Button8.PerformClick()
+        main.CheckBox1.Checked = True
+        main.CheckBox1.Checked = False
     End Sub
 End Class

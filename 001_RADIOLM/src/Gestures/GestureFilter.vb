@@ -235,7 +235,7 @@ Namespace RADIO_LM.Gestures
 			recordGesture = GestureType.None
 			If upGesture Or downGesture Then
 				If rightGesture Or leftGesture Then
-					recordGesture = InterpretGesture(gestureStart, gestureEnd, upGesture, downGesture, rightGesture, leftGesture)
+					recordGesture = InterpretGesture(gestureStart, gestureEnd, upGesture, downGesture, leftGesture, rightGesture)
 				Else
 					If upGesture Then
 						recordGesture = GestureType.Up
@@ -246,9 +246,9 @@ Namespace RADIO_LM.Gestures
 			Else
 				If rightGesture Or leftGesture Then
 					If rightGesture Then
-						recordGesture = GestureType.Left
-					Else
 						recordGesture = GestureType.Right
+					Else
+						recordGesture = GestureType.Left
 					End If
 				End If
 			End If
@@ -311,13 +311,13 @@ Namespace RADIO_LM.Gestures
 			ElseIf Down Then
 				If Left Then
 					If cUp > cDown Then
-						retVal = GestureType.DownAndRight
+						retVal = GestureType.DownAndLeft
 					Else
 						retVal = GestureType.LeftAndDown
 					End If
 				Else
 					If cUp > cDown Then
-						retVal = GestureType.DownAndLeft
+						retVal = GestureType.DownAndRight
 					Else
 						retVal = GestureType.RightAndDown
 					End If

@@ -35,8 +35,8 @@ Public Class first
             BrowseStations.Close()
 
         ElseIf ProgressBar1.Value = 999 Then
-            Me.Close()
             Sucess.Show()
+            Me.Close()
 
         End If
     End Sub

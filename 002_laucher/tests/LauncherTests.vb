@@ -12,21 +12,27 @@ Public Class LauncherTests
     End Sub
 
     <Fact>
-    Public Sub FirstShowsTheSearchClosesItAndEndsOnSucess()
+    Public Sub LauncherShowsTheSearchThenEndsOnSucess()
         Dim preparation As first = first
         preparation.Timer2.Interval = 1
-        preparation.Show()
-        PumpUntil(Function() preparation.ProgressBar1.Value >= 30)
-        Dim search As BrowseStations = BrowseStations
-        Assert.True(search.Visible)
-        PumpUntil(Function() preparation.ProgressBar1.Value >= 150)
-        Assert.True(search.IsDisposed)
-        PumpUntil(Function() preparation.IsDisposed)
-        Dim ready As Sucess = Sucess
-        Assert.True(ready.Visible)
-        Assert.Equal("RadioLM je spreman za rad!!!", ready.Label1.Text)
-        ready.Button3.PerformClick()
-        PumpUntil(Function() ready.IsDisposed)
+        Dim searchShown, searchClosed As Boolean
+        Dim ready As String = Nothing
+        Using watcher As New Timer With {.Interval = 1}
+            AddHandler watcher.Tick, Sub()
+                                         Dim value As Integer = preparation.ProgressBar1.Value
+                                         If value >= 30 AndAlso value < 150 Then searchShown = BrowseStations.Visible
+                                         If value >= 150 Then searchClosed = Not Application.OpenForms.OfType(Of BrowseStations)().Any()
+                                         For Each done As Sucess In Application.OpenForms.OfType(Of Sucess)().ToList()
+                                             ready = done.Label1.Text
+                                             done.Button3.PerformClick()
+                                         Next
+                                     End Sub
+            watcher.Start()
+            My.Application.Run({})
+        End Using
+        Assert.True(searchShown)
+        Assert.True(searchClosed)
+        Assert.Equal("RadioLM je spreman za rad!!!", ready)
     End Sub
 
     <Fact>

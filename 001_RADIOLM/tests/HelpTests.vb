@@ -14,6 +14,7 @@ Public Class HelpTests
         help.Button4.PerformClick()
         help.Button6.PerformClick()
         Assert.True(AboutForm.Visible AndAlso License.Visible AndAlso Topics.Visible AndAlso Login.Visible AndAlso My.Forms.start.Visible)
+        Assert.Contains("VERZIJA: 1.1.1", AboutForm.Controls.Cast(Of Control)().Select(Function(c) c.Text))
         help.Button5.PerformClick()
         PumpUntil(Function() help.IsDisposed)
     End Sub

@@ -98,6 +98,8 @@ Public Class PlayerTests
         Dim main As Form1 = Start("AutoStartStation == 0")
         main.PrikažiRadioStaniceToolStripMenuItem.PerformClick()
         Assert.True(ViewStations.Visible)
+        Dim lines As ListBox.ObjectCollection = ViewStations.ListBox1.Items
+        Assert.Equal({16, "88.30 MHz - RadioTunes 80s", "106.80 MHz - Radio TopFM"}, {lines.Count, lines(0), lines(15)})
         main.Button13.PerformClick()
         Assert.True(AutoStart.Visible)
         AutoStart.Close()

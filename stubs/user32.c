@@ -4,7 +4,9 @@
  *   SendMessageW - takes Form1's WM_APPCOMMAND volume commands (the command sits in lParam's high
  *                  word: 8 mute, 9 down, 10 up), keeps a master volume of 0 to 100 and a mute
  *                  flag, and prints each change to standard error;
- *   PostMessage  - accepts the message the gesture filter posts.
+ *   PostMessage  - accepts the message the gesture filter posts;
+ *   MasterVolume - returns the master volume, or -1 while muted: the tests read it, nothing in
+ *                  the program calls it.
  * The build compiles it beside App.exe, and App.config maps user32 to it for Mono.
  */
 #include <stdint.h>
@@ -44,4 +46,9 @@ intptr_t SendMessageW(intptr_t hwnd, int msg, intptr_t wparam, intptr_t lparam)
 int PostMessage(intptr_t hwnd, int msg, int wparam, int lparam)
 {
     return 1;
+}
+
+int MasterVolume(void)
+{
+    return muted ? -1 : volume;
 }

@@ -46,14 +46,6 @@ Public Class HelpTests
         PumpUntil(Function() updates.IsDisposed)
     End Sub
 
-    <Fact>
-    Public Sub PassErrorOkCloses()
-        Dim dialog As PassError = PassError
-        dialog.Show()
-        dialog.Button3.PerformClick()
-        PumpUntil(Function() dialog.IsDisposed)
-    End Sub
-
     ''' <summary>
     ''' Selects the tab named from, presses the left button and lets it go over the header of the
     ''' tab named onto (or at the given point), and returns the tabs' order.

@@ -111,12 +111,21 @@ Public Class PlayerTests
         PumpUntil(Function() main.IsDisposed)
     End Sub
 
+    Private Declare Function MasterVolume Lib "user32" () As Integer
+
     <Fact>
     Public Sub VolumeButtonsRunThroughTheStandIn()
         Dim main As Form1 = Start("AutoStartStation == 0")
+        Dim level As Integer = MasterVolume()
         main.Button9.PerformClick()
+        Assert.Equal(level + 1, MasterVolume())
+        level = MasterVolume()
         main.Button8.PerformClick()
+        Assert.Equal(level - 1, MasterVolume())
+        level = MasterVolume()
         main.CheckBox1.Checked = True
+        Assert.Equal(-1, MasterVolume())
         main.CheckBox1.Checked = False
+        Assert.Equal(level, MasterVolume())
     End Sub
 End Class

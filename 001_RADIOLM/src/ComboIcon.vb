@@ -39,6 +39,7 @@ Public Class ComboIcon
         _ItemSize = ListaImg1.ImageSize
         Dim _Rect As New Rectangle
         _Rect = e.Bounds
+        Dim _Brush As New SolidBrush(e.ForeColor)
         ' Items that are not ComboBoxIconItem fail the cast and are drawn through ToString below.
         Try
             '//Get item
@@ -51,23 +52,24 @@ Public Class ComboIcon
 
                 ImageList.Draw(e.Graphics, _Rect.Left, _Rect.Top, _Item.ImageIndex)
                 '//Draw text:
-                e.Graphics.DrawString(_Item.Text, e.Font, New SolidBrush(e.ForeColor), _Rect.Left + _ItemSize.Width, _Rect.Top)
+                e.Graphics.DrawString(_Item.Text, e.Font, _Brush, _Rect.Left + _ItemSize.Width, _Rect.Top)
             Else
                 '//Only draw text:
-                e.Graphics.DrawString(_Item.Text, e.Font, New SolidBrush(e.ForeColor), _Rect.Left, _Rect.Top)
+                e.Graphics.DrawString(_Item.Text, e.Font, _Brush, _Rect.Left, _Rect.Top)
             End If
         Catch ex As Exception
             ' Index -1 is the edit area with no item, so the control's own Text is drawn.
             If (e.Index <> -1) Then
                 '//Draw only text:
-                e.Graphics.DrawString(Items(e.Index).ToString, e.Font, New SolidBrush(e.ForeColor), _Rect.Left, _Rect.Top)
+                e.Graphics.DrawString(Items(e.Index).ToString, e.Font, _Brush, _Rect.Left, _Rect.Top)
             Else
                 '//Enable Editing, otherwise the user region
                 '  will only show the icon
-                e.Graphics.DrawString(Me.Text, e.Font, New SolidBrush(e.ForeColor), _Rect.Left, _Rect.Top)
+                e.Graphics.DrawString(Me.Text, e.Font, _Brush, _Rect.Left, _Rect.Top)
             End If
 
         End Try
+        _Brush.Dispose()
 
         MyBase.OnDrawItem(e)
 

@@ -22,9 +22,8 @@ Partial Public Class Form1
             ' The widget shows the same frequency text as Label1. Both must be written in each
             ' block or the two windows will disagree after a scroll.
             MiniWidget.Label1.Text = "87.60 MHz"
-            ' A no-signal block never calls decoder.WebBrowser1.Navigate. The embedded browser
-            ' therefore keeps showing whatever station page was loaded last; only the labels
-            ' change.
+            ' A no-signal block does not navigate itself; the check at the end of this handler
+            ' stops the station page that was loaded last.
             Label2.Text = "Nema signala"
             MiniWidget.Label2.Text = "Nema signala"
             ' Label12, Label7, Label17, Label19 and Label21 are all reset to the placeholder. This
@@ -2340,8 +2339,8 @@ Partial Public Class Form1
             Label21.Text = "Infromacija nije dostupna"
         End If
         ' Value 200 is the highest position tested: 87.50 + 20.00 = 107.50 MHz. Any Value outside
-        ' 0 to 200 matches no block, so every label keeps its previous text and the browser is not
-        ' navigated.
+        ' 0 to 200 matches no block, so every label keeps its previous text and no station page is
+        ' loaded.
         If TrackBar1.Value = 200 Then
             Label1.Text = "107.50 MHz"
             Label2.Text = "Nema signala"
@@ -2353,6 +2352,8 @@ Partial Public Class Form1
             Label19.Text = "Infromacija nije dostupna"
             Label21.Text = "Infromacija nije dostupna"
         End If
+        ' A no-signal position stops the station that was playing, as Zaustavi does.
+        If Label2.Text = "Nema signala" Then decoder.WebBrowser1.Navigate("www.stopasasa.ru")
     End Sub
 
 #End Region

@@ -261,9 +261,9 @@ Public Class InitialForm
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        ' Writes the box contents to Core32.txt in the user's Documents folder. The file is in
-        ' rich-text format, without OLE objects.
-        RichTextBox1.SaveFile(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Core32.txt", RichTextBoxStreamType.RichNoOleObjs)
+        ' Writes the box contents as plain text to Core32.txt in the current folder, where
+        ' InitialForm_Load reads it.
+        RichTextBox1.SaveFile("Core32.txt", RichTextBoxStreamType.PlainText)
     End Sub
 
     Private Sub Label3_Click(sender As Object, e As EventArgs) Handles Label3.Click

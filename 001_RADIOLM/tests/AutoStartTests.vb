@@ -10,6 +10,11 @@ Public Class AutoStartTests
         Assert.Equal(187, main.TrackBar1.Value)
         Assert.Equal({"106.20 MHz", "Radio Javor", "106.20 MHz", "Srbija(Ivanjica)", "Pop"}, {main.Label1.Text, main.Label2.Text, main.Label12.Text, main.Label7.Text, main.Label17.Text})
         Assert.Equal({"106.20 MHz", "Radio Javor"}, {MiniWidget.Label1.Text, MiniWidget.Label2.Text})
+        ' The splash's save writes the choice it read back where the next start reads it.
+        InitialForm.Show()
+        File.Delete("Core32.txt")
+        InitialForm.Button2.PerformClick()
+        Assert.Equal("AutoStartStation == 7", File.ReadAllText("Core32.txt"))
     End Sub
 
     <Fact>

@@ -73,7 +73,7 @@ Public Class BrowseStations
         ElseIf ProgressBar1.Value = 14 Then
             Label2.Text = "Pretaga stanica(15%)"
         ElseIf ProgressBar1.Value = 15 Then
-            Label2.Text = "Pretaga stanica(18%) this is a test" & vbCrLf & "123"
+            Label2.Text = "Pretaga stanica(18%)"
         ElseIf ProgressBar1.Value = 16 Then
             Label2.Text = "Pretaga stanica(18%)"
         ElseIf ProgressBar1.Value = 17 Then
@@ -147,7 +147,7 @@ Public Class BrowseStations
             Label2.Text = "Dodavanje RADIO stanica:" + vbCrLf + "1.RadioTunes 80s" + vbCrLf + "2.Radio Vladimirci" + vbCrLf + "3.Radio Pingvin"
         ElseIf ProgressBar1.Value = 70 Then
             Label2.Text = "Dodavanje RADIO stanica:" + vbCrLf + "1.RadioTunes 80s" + vbCrLf + "2.Radio Vladimirci" + vbCrLf + "3.Radio Pingvin" + vbCrLf + "4.Radio Morava"
-        ElseIf ProgressBar1.Value = 70 Then
+        ElseIf ProgressBar1.Value = 72 Then
             Label2.Text = "Dodavanje RADIO stanica:" + vbCrLf + "1.RadioTunes 80s" + vbCrLf + "2.Radio Vladimirci" + vbCrLf + "3.Radio Pingvin" + vbCrLf + "4.Radio Morava" + vbCrLf + "5.Radio B92"
         ElseIf ProgressBar1.Value = 71 Then
 

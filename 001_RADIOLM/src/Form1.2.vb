@@ -2352,8 +2352,8 @@ Partial Public Class Form1
             Label19.Text = "Infromacija nije dostupna"
             Label21.Text = "Infromacija nije dostupna"
         End If
-        ' A no-signal position stops the station that was playing, as Zaustavi does.
-        If Label2.Text = "Nema signala" Then decoder.WebBrowser1.Navigate("www.stopasasa.ru")
+        ' A no-signal position stops the station that was playing through Zaustavi's handler.
+        If Label2.Text = "Nema signala" Then Button2_Click(sender, e)
     End Sub
 
 #End Region

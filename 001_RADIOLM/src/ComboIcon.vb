@@ -33,12 +33,10 @@ Public Class ComboIcon
 
         '//Create a ComboBoxIconItem class (deriving from ComboBoxItem) 
         '  and assign an Image Property:
-        Dim _Item As New ComboBoxIconItem
-        Dim _ItemSize As New Size
+        Dim _Item As ComboBoxIconItem
         ' The text is shifted right by one image width when an icon is drawn.
-        _ItemSize = ListaImg1.ImageSize
-        Dim _Rect As New Rectangle
-        _Rect = e.Bounds
+        Dim _ItemSize As Size = ListaImg1.ImageSize
+        Dim _Rect As Rectangle = e.Bounds
         Dim _Brush As New SolidBrush(e.ForeColor)
         ' Items that are not ComboBoxIconItem fail the cast and are drawn through ToString below.
         Try

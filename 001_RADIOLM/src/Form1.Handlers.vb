@@ -44,20 +44,17 @@ Partial Public Class Form1
 
     Private Sub PlavaToolStripMenuItem1_Click(sender As Object, e As EventArgs)
 
-        Dim temaboja As System.Drawing.Color
         Me.BackColor = Color.Blue
         Me.MenuStrip1.BackColor = Color.Blue
     End Sub
 
     Private Sub CyanToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        Dim temaboja As System.Drawing.Color
         Me.BackColor = Color.Cyan
         Me.MenuStrip1.BackColor = Color.Cyan
     End Sub
 
     Private Sub PlavaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PlavaToolStripMenuItem.Click
 
-        Dim temaboja As System.Drawing.Color
         ' Each form is reached through its Visual Basic default instance. Such an instance is
         ' created on first use if it does not exist yet, and setting BackColor does not show it. A
         ' form added later must also be listed in every theme handler, or it keeps its old colour.
@@ -93,13 +90,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub KlasičnaToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        Dim temaboja As System.Drawing.Color
         Me.BackColor = Color.BlueViolet
         Me.MenuStrip1.BackColor = Color.BlueViolet
     End Sub
 
     Private Sub DarkCyanToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        Dim temaboja As System.Drawing.Color
         Me.BackColor = Color.DarkCyan
         Me.MenuStrip1.BackColor = Color.DarkCyan
 
@@ -262,7 +257,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub CyanToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles CyanToolStripMenuItem1.Click
-        Dim temaboja As System.Drawing.Color
         ' This is the same list of forms as in the other theme handlers, so any form added or
         ' removed must be changed in all of them together.
         Me.BackColor = Color.Cyan
@@ -298,7 +292,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub LjubičastaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LjubičastaToolStripMenuItem.Click
-        Dim temaboja As System.Drawing.Color
         Me.BackColor = Color.BlueViolet
         Me.MenuStrip1.BackColor = Color.BlueViolet
         recordsucess.BackColor = Color.BlueViolet
@@ -332,7 +325,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub DarkToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DarkToolStripMenuItem.Click
-        Dim temaboja As System.Drawing.Color
         Me.BackColor = Color.DarkCyan
         Me.MenuStrip1.BackColor = Color.DarkCyan
         recordsucess.BackColor = Color.DarkCyan
@@ -369,7 +361,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ZelenaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ZelenaToolStripMenuItem.Click
-        Dim temaboja As System.Drawing.Color
         Me.BackColor = Color.Green
         Me.MenuStrip1.BackColor = Color.Green
         recordsucess.BackColor = Color.Green
@@ -403,7 +394,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub BelaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BelaToolStripMenuItem.Click
-        Dim temaboja As System.Drawing.Color
         Me.BackColor = Color.White
         Me.MenuStrip1.BackColor = Color.White
         recordsucess.BackColor = Color.White

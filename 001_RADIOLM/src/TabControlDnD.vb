@@ -33,7 +33,6 @@ Public Class TabControlDnD
         If e.Button = MouseButtons.Left AndAlso _TabPage IsNot Nothing Then
             Dim TabHover As TabPage = GetTabPageFromXY(e.X, e.Y)
             If TabHover IsNot Nothing Then
-                Dim TabBounds As Rectangle = GetTabRect(TabPages.IndexOf(TabHover))
                 If TabPages.IndexOf(TabHover) < TabPages.IndexOf(_TabPage) Then
                     Cursor = Cursors.PanWest
                 ElseIf TabPages.IndexOf(TabHover) > TabPages.IndexOf(_TabPage) Then
@@ -57,10 +56,8 @@ Public Class TabControlDnD
     Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
         If e.Button = MouseButtons.Left AndAlso _TabPage IsNot Nothing Then
             Dim TabHover As TabPage = GetTabPageFromXY(e.X, e.Y)
-            Dim TabBounds As Rectangle
             ' Dropping onto the source itself, or outside any header, leaves the order unchanged.
             If TabHover IsNot Nothing AndAlso Not TabHover.Equals(_TabPage) Then
-                TabBounds = GetTabRect(TabPages.IndexOf(TabHover))
                 If TabPages.IndexOf(TabHover) < TabPages.IndexOf(_TabPage) Then
                     ' Remove before Insert, then read IndexOf again, because removal shifts later
                     ' indexes. Tabs A B C D, D dropped on B: removing D leaves B at 1, so D lands

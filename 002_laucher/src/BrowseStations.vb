@@ -3,7 +3,6 @@
 ''' and Label2 shows the text tied to that value.
 ''' </summary>
 Public Class BrowseStations
-    Dim stopwatch As New Stopwatch
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub

@@ -1,5 +1,4 @@
 Public Class first
-    Dim stopwatch As New Stopwatch
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()

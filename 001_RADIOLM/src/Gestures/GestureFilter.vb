@@ -220,12 +220,12 @@ Namespace RADIO_LM.Gestures
 				If Math.Abs(x) > Math.Abs(y) Then
 					' A diagonal whose main axis is over 7 times the other collapses to a straight
 					' stroke, e.g. x=80, y=10 gives 8 and drops the vertical part.
-					If (Math.Abs(x) / (Math.Abs(y) * 1.0)) > 7 Then
+					If Math.Abs(x) / Math.Abs(y) > 7 Then
 						upGesture = False
 						downGesture = False
 					End If
 				Else
-					If (Math.Abs(y) / (Math.Abs(x) * 1.0)) > 7 Then
+					If Math.Abs(y) / Math.Abs(x) > 7 Then
 						rightGesture = False
 						leftGesture = False
 					End If

@@ -265,7 +265,7 @@ Partial Public Class Form1
             Label19.Text = "Infromacija nije dostupna"
             Label21.Text = "Infromacija nije dostupna"
         End If
-        ' Value 20 has three blocks (here, 258 and 267), and all three run on every scroll to
+        ' Value 20 has three blocks (this one and two below), and all three run on every scroll to
         ' position 20. This is the only one that updates MiniWidget. Label1, Label2 and the detail
         ' labels on the form are written again by the two later blocks, so a change made only here
         ' will be overwritten.
@@ -280,7 +280,7 @@ Partial Public Class Form1
             Label19.Text = "Infromacija nije dostupna"
             Label21.Text = "Infromacija nije dostupna"
         End If
-        ' Value 21 also has a second block, at 276, which runs after this one. The form and widget
+        ' Value 21 also has a second block, further below, which runs after this one. The form and widget
         ' labels set here are all replaced by that later block, so the no-signal text below is
         ' never what stays visible for 89.60 MHz.
         If TrackBar1.Value = 21 Then
@@ -294,8 +294,8 @@ Partial Public Class Form1
             Label19.Text = "Infromacija nije dostupna"
             Label21.Text = "Infromacija nije dostupna"
         End If
-        ' Second block for Value 20. It rewrites the form labels with the same text as the block
-        ' at 236 and leaves MiniWidget untouched, so the widget keeps what 236 wrote.
+        ' Second block for Value 20. It rewrites the form labels with the same text as the first
+        ' block and leaves MiniWidget untouched, so the widget keeps what the first block wrote.
         If TrackBar1.Value = 20 Then
             Label1.Text = "89.50 MHz"
             Label2.Text = "Nema signala"
@@ -316,7 +316,7 @@ Partial Public Class Form1
             Label19.Text = "Infromacija nije dostupna"
             Label21.Text = "Infromacija nije dostupna"
         End If
-        ' Runs after the Value 21 block at 247 and overwrites every label that block set. It must
+        ' Runs after the first Value 21 block and overwrites every label that block set. It must
         ' stay below that block: moved above it, 89.60 MHz would end up showing "Nema signala"
         ' with the station's page still loaded in the browser.
         If TrackBar1.Value = 21 Then

@@ -107,7 +107,7 @@ Namespace RADIO_LM.Gestures
 		''' <summary>
 		''' In-progress hysteresis value.
 		''' </summary>
-		Protected hysteria As Integer = DEFAULT_HYSTERESIS_PIXELS
+		Protected hysteresis As Integer = DEFAULT_HYSTERESIS_PIXELS
 
 		''' <summary>
 		''' Used by the GestureType property.

@@ -10,52 +10,8 @@ namespace RADIO_LM
         [System.Diagnostics.DebuggerNonUserCode()]
         public Form2() 
         {
-            // Registers this instance before any controls exist.
-            __ENCAddToList(this);
             InitializeComponent();
         }
-
-        [System.Diagnostics.DebuggerNonUserCode()]
-        private static void __ENCAddToList(object value)
-        {
-            // The list is static and shared by every instance, so adds and sweeps are serialised
-            // across threads.
-            lock (__ENCList)
-            {
-                // Compaction runs only when the list is full, so dead entries are swept before the
-                // backing array would double.
-                if ((__ENCList.Count == __ENCList.Capacity))
-                {
-                    int newIndex = 0;
-                    int oldIndex = 0;
-                    int limit = (__ENCList.Count - 1);
-                    // Live entries slide down to the front in their original order; newIndex
-                    // counts how many were kept so far.
-                    for (oldIndex = 0; (oldIndex <= limit); oldIndex++)
-                    {
-                        if (__ENCList[oldIndex].IsAlive)
-                        {
-                            if ((oldIndex != newIndex))
-                            {
-                                __ENCList[newIndex] = __ENCList[oldIndex];
-                            }
-                            newIndex = (newIndex + 1);
-                        }
-                    }
-                    // Drops the tail left over after compaction, e.g. 8 entries with 3 alive
-                    // leaves indices 3 to 7 to remove.
-                    __ENCList.RemoveRange(newIndex, (__ENCList.Count - newIndex));
-                    // Shrinking capacity to the live count makes the next Add trigger another
-                    // sweep once the list fills again.
-                    __ENCList.Capacity = __ENCList.Count;
-                }
-                // Weak references let forms tracked here still be collected; only the dead ones
-                // are dropped when the list would otherwise grow.
-                __ENCList.Add(new System.WeakReference(RuntimeHelpers.GetObjectValue(value)));
-            }
-        }
-
-        private static System.Collections.Generic.List<WeakReference> __ENCList = new System.Collections.Generic.List<WeakReference>();
 
         // Form overrides dispose to clean up the component list.
         [System.Diagnostics.DebuggerNonUserCode()]
